@@ -1,0 +1,116 @@
+Imports System.Xml
+
+Public Class isologismos
+    Dim Xmlstr As String = "c:\data.xml"
+
+    Private Sub isologismos_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+        If My.Computer.FileSystem.FileExists(Xmlstr) Then
+            Dim settings As New XmlReaderSettings()
+            ' The file cannot load a DTD or any external resource.
+            settings.DtdProcessing = DtdProcessing.Prohibit
+            settings.XmlResolver = Nothing
+            Using reader As XmlReader = XmlReader.Create(Xmlstr, settings)
+                Me.DataSet1.ReadXml(reader)
+            End Using
+        End If
+        DateTimePicker2.Value = Now
+
+        Try
+        Catch ex As Exception
+            MsgBox(Err.Description, , "Beehive")
+        End Try
+        Button2.Visible = False
+    End Sub
+
+    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+
+        Dim f As Double
+
+        Dim ex As Double
+
+        Dim i As Integer
+
+        ' Dates inside # are read month first, so this format keeps month/day order; time of day
+        ' is dropped, so both bounds are midnights.
+        ExpencesBindingSource.Filter = String.Format("expdate >= #{0:M/dd/yyyy}# AND expDate <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
+        IncomeBindingSource.Filter = String.Format("incdate >= #{0:M/dd/yyyy}# AND incdate <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
+
+        ' Column 2 is "cost" here and "ammount" below; the hidden grids show only the filtered
+        ' rows, so the filters must be set before summing. No rows gives 0.
+        For i = 0 To ExpencesBindingSource.Count - 1
+            ex = ex + ExpencesDataGridView.Item(2, i).Value
+        Next
+        TextBox1.Text = ex & "€"
+
+
+        For i = 0 To IncomeBindingSource.Count - 1
+            f = f + IncomeDataGridView.Item(2, i).Value
+        Next
+        TextBox2.Text = f & "€"
+        Button2.Visible = True
+
+        Dim sum1 As Double
+        sum1 = f - ex
+        ' Income 150 and expenses 200 give -50€ in red; zero is blue and a surplus is green.
+        If sum1 = 0 Then
+            sum.ForeColor = Color.Blue
+        ElseIf sum1 > 0 Then
+            sum.ForeColor = Color.LimeGreen
+        ElseIf sum1 < 0 Then
+            sum.ForeColor = Color.Red
+        End If
+        sum.Text = sum1 & "€"
+    End Sub
+
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+        Chart1.DataSource = ExpencesBindingSource
+        Chart2.DataSource = IncomeBindingSource
+        ' "Series1" is found only on the first click, since it is renamed below; that is why the
+        ' button is disabled after one use.
+        Dim S As DataVisualization.Charting.Series = Chart1.Series("Series1")
+        S.Name = "Eξοδα"
+        Dim T As DataVisualization.Charting.Series = Chart2.Series("Series1")
+        T.Name = "Εσοδα"
+        Chart1.Series(S.Name).XValueMember = "expdate"
+        Chart1.Series(S.Name).YValueMembers = "cost"
+
+        Chart2.Series(T.Name).XValueMember = "incdate"
+        Chart2.Series(T.Name).YValueMembers = "ammount"
+        Button2.Enabled = False
+    End Sub
+
+
+    Public Sub New1(ByVal ChartData As System.Data.DataSet)
+        Dim I As Integer
+        Dim X As Integer
+        Dim Series() As DataVisualization.Charting.Series
+        InitializeComponent()
+        Dim ChartArea As New DataVisualization.Charting.ChartArea
+        Dim Legend As New DataVisualization.Charting.Legend
+
+        ReDim Series(ChartData.Tables.Count - 1)
+        Dim Chart As New DataVisualization.Charting.Chart
+        Me.Controls.Add(Chart)
+        Chart.ChartAreas.Add(ChartArea)
+        Chart.Legends.Add(Legend)
+        ' Each table becomes one series, with column 0 as X and column 1 as Y.
+        For I = 0 To ChartData.Tables.Count - 1
+            Series(I) = New DataVisualization.Charting.Series
+            Series(I).Name = ChartData.Tables(I).TableName
+            Chart.Series.Add(Series(I).Name)
+            With Chart.Series.Item(Series(I).Name)
+                For X = 0 To ChartData.Tables(I).Rows.Count - 1
+                    .Points.AddXY(ChartData.Tables(I).Rows(X).Item(0), ChartData.Tables(I).Rows(X).Item(1))
+                Next
+            End With
+        Next
+        Chart.Dock = DockStyle.Fill
+        Chart.TabIndex = 0
+    End Sub
+
+    Private Sub Button3_Click_1(sender As System.Object, e As System.EventArgs)
+        New1(Me.DataSet1)
+    End Sub
+
+ 
+End Class
