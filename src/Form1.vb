@@ -11,6 +11,9 @@ Public Class Form1
         If My.Computer.FileSystem.FileExists(Xmlstr) Then
             Me.DataSet1.ReadXml(Xmlstr)
         End If
+        ' Mono drops this DataMember when the designer sets it before the hive list exists, and
+        ' the grid then lists hives; set again, it lists the current hive's inspections.
+        InspectBindingSource.DataMember = "FK_hive_inspect"
         Try
 
         Catch ex As Exception
