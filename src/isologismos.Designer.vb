@@ -83,6 +83,7 @@ Partial Class isologismos
         '
         'IncomeDataGridView
         '
+        Me.IncomeDataGridView.AllowUserToAddRows = False
         Me.IncomeDataGridView.AutoGenerateColumns = False
         Me.IncomeDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.IncomeDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
@@ -132,6 +133,7 @@ Partial Class isologismos
         '
         'ExpencesDataGridView
         '
+        Me.ExpencesDataGridView.AllowUserToAddRows = False
         Me.ExpencesDataGridView.AutoGenerateColumns = False
         Me.ExpencesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.ExpencesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
