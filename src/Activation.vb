@@ -12,7 +12,7 @@ Public Class Activation
     Private validkey As Boolean = False
     Private pathstr1 As String = "https://www.dropbox.com/home/beehive/licence.xml"
     Private pathstr2 As String = "http://www.licencehost.example/licence.xml"
-    Private pathstr As String = "ftp://www.licencehost.example/licence.xml"
+    Private pathstr As String = My.Settings.LicencePath
     Private tempxml As String = Application.StartupPath + "/licence.xml"
     Private WithEvents client As New WebClient() 'ftp object
 
