@@ -5,10 +5,9 @@ Public Class ActivationTests
 
     <Fact>
     Public Sub ActivationIsRefusedByTheLicenceServer()
-        Dim port As Integer
         Dim probe As New Sockets.TcpListener(IPAddress.Loopback, 0)
         probe.Start()
-        port = CType(probe.LocalEndpoint, IPEndPoint).Port
+        Dim port As Integer = CType(probe.LocalEndpoint, IPEndPoint).Port
         probe.Stop()
         Dim serverExe As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LicenceServer.exe")
         Using server As Process = Process.Start(New ProcessStartInfo("mono", """" & serverExe & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
