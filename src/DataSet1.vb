@@ -9,5 +9,9 @@ Public Class DataSet1
         Using schema As IO.Stream = GetType(DataSet1).Assembly.GetManifestResourceStream("WindowsApplication1.DataSet1.xsd")
             ReadXmlSchema(schema)
         End Using
+        ' A new row holds the date its picker shows, so the date binding has a value to show.
+        For Each dateColumn As String() In {({"hive", "buydate"}), ({"inspect", "insdate"}), ({"expences", "expdate"}), ({"income", "incdate"})}
+            Tables(dateColumn(0)).Columns(dateColumn(1)).DefaultValue = Date.Today
+        Next
     End Sub
 End Class

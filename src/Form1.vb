@@ -8,12 +8,14 @@ Public Class Form1
 
         ' On first run there is no file, so the form starts with an empty DataSet and the first
         ' save creates it.
+        InspectDataGridView.DataSource = Nothing
         If My.Computer.FileSystem.FileExists(Xmlstr) Then
             Me.DataSet1.ReadXml(Xmlstr)
         End If
-        ' Mono drops this DataMember when the designer sets it before the hive list exists, and
-        ' the grid then lists hives; set again, it lists the current hive's inspections.
+        ' Mono drops this DataMember while the designer sets it up, so the grid, unbound while the
+        ' file is read (else it adds a blank hive), is bound again once it lists inspections.
         InspectBindingSource.DataMember = "FK_hive_inspect"
+        InspectDataGridView.DataSource = InspectBindingSource
         Try
 
         Catch ex As Exception

@@ -1,28 +1,28 @@
 Public Class LedgerTests
 
-    ' The first entry goes through the navigator and the text boxes. Mono's navigator stays on the
-    ' current row after Add, and moving onto a new row with no date fails in its DateTimePicker
-    ' binding, so the second entry goes straight into the list that the navigator adds to.
-    Private Shared Sub AddTwo(addNew As ToolStripButton, source As BindingSource, typeBox As Control, amountBox As Control, amountColumn As String, amounts As String())
+    ' Two entries as a user makes them: ➕, type, ➕, Next onto the new row, type.
+    Private Shared Sub AddTwo(addNew As ToolStripButton, moveNext As ToolStripButton, typeBox As Control, amountBox As Control, amounts As String())
         addNew.PerformClick()
         TypeInto(typeBox, "first")
         TypeInto(amountBox, amounts(0))
-        Dim second As DataRowView = source.AddNew()
-        second("type") = "second"
-        second(amountColumn) = amounts(1)
-        second.EndEdit()
+        addNew.PerformClick()
+        moveNext.PerformClick()
+        TypeInto(typeBox, "second")
+        TypeInto(amountBox, amounts(1))
     End Sub
 
     <Fact>
     Public Sub ExpensesAreSavedAndListedAgain()
         InNewFolder()
         Dim form = Open(New WindowsApplication1.expences())
-        AddTwo(form.BindingNavigatorAddNewItem, form.ExpencesBindingSource, form.TypeTextBox, form.CostTextBox, "cost", {"12.5", "40"})
+        AddTwo(form.BindingNavigatorAddNewItem, form.BindingNavigatorMoveNextItem, form.TypeTextBox, form.CostTextBox, {"12.5", "40"})
         form.ExpencesBindingNavigatorSaveItem.PerformClick()
         form.Close()
 
         Dim again = Open(New WindowsApplication1.expences())
-        Assert.Equal({12.5, 40.0}, again.ExpencesBindingSource.Cast(Of DataRowView)().Select(Function(row) row("cost")))
+        Dim rows = again.ExpencesBindingSource.Cast(Of DataRowView)()
+        Assert.Equal({12.5, 40.0}, rows.Select(Function(row) row("cost")))
+        Assert.All(rows, Sub(row) Assert.Equal(Date.Today, row("expdate")))
         again.Close()
     End Sub
 
@@ -30,12 +30,14 @@ Public Class LedgerTests
     Public Sub IncomeIsSavedAndListedAgain()
         InNewFolder()
         Dim form = Open(New WindowsApplication1.incomeFrm())
-        AddTwo(form.BindingNavigatorAddNewItem, form.IncomeBindingSource, form.TypeTextBox, form.AmmountTextBox, "ammount", {"150", "75.5"})
+        AddTwo(form.BindingNavigatorAddNewItem, form.BindingNavigatorMoveNextItem, form.TypeTextBox, form.AmmountTextBox, {"150", "75.5"})
         form.IncomeBindingNavigatorSaveItem.PerformClick()
         form.Close()
 
         Dim again = Open(New WindowsApplication1.incomeFrm())
-        Assert.Equal({150.0, 75.5}, again.IncomeBindingSource.Cast(Of DataRowView)().Select(Function(row) row("ammount")))
+        Dim rows = again.IncomeBindingSource.Cast(Of DataRowView)()
+        Assert.Equal({150.0, 75.5}, rows.Select(Function(row) row("ammount")))
+        Assert.All(rows, Sub(row) Assert.Equal(Date.Today, row("incdate")))
         again.Close()
     End Sub
 
