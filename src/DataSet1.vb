@@ -10,8 +10,9 @@ Public Class DataSet1
             ReadXmlSchema(schema)
         End Using
         ' A new row holds the date its picker shows, so the date binding has a value to show.
-        For Each dateColumn As String() In {({"hive", "buydate"}), ({"inspect", "insdate"}), ({"expences", "expdate"}), ({"income", "incdate"})}
-            Tables(dateColumn(0)).Columns(dateColumn(1)).DefaultValue = Date.Today
-        Next
+        Tables("hive").Columns("buydate").DefaultValue = Date.Today
+        Tables("inspect").Columns("insdate").DefaultValue = Date.Today
+        Tables("expences").Columns("expdate").DefaultValue = Date.Today
+        Tables("income").Columns("incdate").DefaultValue = Date.Today
     End Sub
 End Class

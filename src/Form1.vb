@@ -6,9 +6,9 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Activation.Close()
 
+        InspectDataGridView.DataSource = Nothing
         ' On first run there is no file, so the form starts with an empty DataSet and the first
         ' save creates it.
-        InspectDataGridView.DataSource = Nothing
         If My.Computer.FileSystem.FileExists(Xmlstr) Then
             Me.DataSet1.ReadXml(Xmlstr)
         End If
