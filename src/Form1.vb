@@ -1,6 +1,6 @@
 Imports System.Xml
 Public Class Form1
-    Dim Xmlstr As String = "c:\data.xml"
+    Dim Xmlstr As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "data.xml")
     Dim xmlData As New XmlDocument
     Dim mediapath As String
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

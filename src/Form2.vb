@@ -1,5 +1,5 @@
 Public Class Form2
-    Dim Xmlstr As String = "c:\data.xml"
+    Dim Xmlstr As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "data.xml")
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Without the file, no rows are read.

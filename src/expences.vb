@@ -1,5 +1,5 @@
 Public Class expences
-    Dim Xmlstr As String = "c:\data.xml"
+    Dim Xmlstr As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "data.xml")
     Private Sub expences_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Without the file the form starts with no rows.
         If My.Computer.FileSystem.FileExists(Xmlstr) Then Me.DataSet1.ReadXml(Xmlstr)

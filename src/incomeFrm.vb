@@ -1,5 +1,5 @@
 Public Class incomeFrm
-    Dim Xmlstr As String = "c:\data.xml"
+    Dim Xmlstr As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "data.xml")
     Private Sub incomeFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' With no file yet, the list starts empty.
         If My.Computer.FileSystem.FileExists(Xmlstr) Then

@@ -1,7 +1,7 @@
 Imports System.Xml
 
 Public Class isologismos
-    Dim Xmlstr As String = "c:\data.xml"
+    Dim Xmlstr As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "data.xml")
 
     Private Sub isologismos_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         If My.Computer.FileSystem.FileExists(Xmlstr) Then

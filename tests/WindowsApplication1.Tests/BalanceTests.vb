@@ -9,8 +9,7 @@ Public Class BalanceTests
         "</DataSet1>"
 
     Private Shared Function OpenWithData() As WindowsApplication1.isologismos
-        InNewFolder()
-        IO.File.WriteAllText("c:\data.xml", Data)
+        IO.File.WriteAllText(InNewFolder(), Data)
         Return Open(New WindowsApplication1.isologismos())
     End Function
 

@@ -1,15 +1,16 @@
-' The forms share one X display and c:\data.xml, so the tests run one at a time.
+' The forms share one X display and data.xml, so the tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Module Forms
 
-    ' Under Mono c:\data.xml is a file of that name in the working directory: each test starts
-    ' in an empty folder of its own.
-    Sub InNewFolder()
+    ' The forms keep data.xml in the user's application data folder, which Mono takes from
+    ' XDG_CONFIG_HOME: each test starts with an empty folder of its own there. Gives the file's path.
+    Function InNewFolder() As String
         Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
-        IO.Directory.SetCurrentDirectory(folder)
-    End Sub
+        Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", folder)
+        Return IO.Path.Combine(folder, "data.xml")
+    End Function
 
     ' Shows a form as the program does; its grids fill from the message queue.
     Function Open(Of T As Form)(form As T) As T

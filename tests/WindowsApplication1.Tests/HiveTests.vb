@@ -2,7 +2,7 @@ Public Class HiveTests
 
     <Fact>
     Public Sub HivesAndTheirInspectionsAreSavedAndReadBack()
-        InNewFolder()
+        Dim dataFile As String = InNewFolder()
         Dim form = Open(New WindowsApplication1.Form1())
         form.BindingNavigatorAddNewItem.PerformClick()
         TypeInto(form.NumberTextBox, "7")
@@ -22,6 +22,7 @@ Public Class HiveTests
             inspection.EndEdit()
         Next
         form.HiveBindingNavigatorSaveItem.PerformClick()
+        Assert.True(IO.File.Exists(dataFile))
         form.Close()
 
         Dim again = Open(New WindowsApplication1.Form1())

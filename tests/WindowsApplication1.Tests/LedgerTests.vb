@@ -13,10 +13,11 @@ Public Class LedgerTests
 
     <Fact>
     Public Sub ExpensesAreSavedAndListedAgain()
-        InNewFolder()
+        Dim dataFile As String = InNewFolder()
         Dim form = Open(New WindowsApplication1.expences())
         AddTwo(form.BindingNavigatorAddNewItem, form.BindingNavigatorMoveNextItem, form.TypeTextBox, form.CostTextBox, {"12.5", "40"})
         form.ExpencesBindingNavigatorSaveItem.PerformClick()
+        Assert.True(IO.File.Exists(dataFile))
         form.Close()
 
         Dim again = Open(New WindowsApplication1.expences())
@@ -28,10 +29,11 @@ Public Class LedgerTests
 
     <Fact>
     Public Sub IncomeIsSavedAndListedAgain()
-        InNewFolder()
+        Dim dataFile As String = InNewFolder()
         Dim form = Open(New WindowsApplication1.incomeFrm())
         AddTwo(form.BindingNavigatorAddNewItem, form.BindingNavigatorMoveNextItem, form.TypeTextBox, form.AmmountTextBox, {"150", "75.5"})
         form.IncomeBindingNavigatorSaveItem.PerformClick()
+        Assert.True(IO.File.Exists(dataFile))
         form.Close()
 
         Dim again = Open(New WindowsApplication1.incomeFrm())
