@@ -21,9 +21,6 @@ Public Class Form2
 
     Public Sub New1(ByVal ChartData As DataSet)
 
-        ' Calling InitializeComponent again builds a second set of designer controls and a new
-        ' DataSet1 field; ChartData still refers to the set passed in.
-        Call InitializeComponent()
         'Build ChartArea and Legend
         Dim chartArea1 As New System.Windows.Forms.DataVisualization.Charting.ChartArea
 
@@ -36,13 +33,12 @@ Public Class Form2
         Me.Controls.Add(chart)
         chart.ChartAreas.Add(chartArea1)
         chart.Legends.Add(legend1)
-        ChartData.Tables.Add("expences")
-        ChartData.Tables.Add("income")
+        If Not ChartData.Tables.Contains("expences") Then ChartData.Tables.Add("expences")
+        If Not ChartData.Tables.Contains("income") Then ChartData.Tables.Add("income")
         Dim expencesSeries As New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim incomeSeries As New System.Windows.Forms.DataVisualization.Charting.Series()
 
-        ' Tables(2) and Tables(3) are the two tables just added only if ChartData held exactly two
-        ' tables before.
+        ' In DataSet1, Tables(2) and Tables(3) are expences and income, as read from the file.
         expencesSeries.Name = ChartData.Tables(2).TableName
         incomeSeries.Name = ChartData.Tables(3).TableName
 
@@ -50,22 +46,22 @@ Public Class Form2
         chart.Series.Add(expencesSeries.Name)
         chart.Series.Add(incomeSeries.Name)
 
-        For sales As UInt16 = 0 To ChartData.Tables(2).Rows.Count - 1
+        For sales As Integer = 0 To ChartData.Tables(2).Rows.Count - 1
 
 
-            ' Columns are read by position: column 2 gives the plotted amount, column 4 the X
-            ' value.
-            length = ChartData.Tables(2).Rows(sales).Item(2)
+            ' Columns are read by position: column 2 gives the plotted amount (0 when none was
+            ' entered), column 4 the X value.
+            length = If(IsDBNull(ChartData.Tables(2).Rows(sales).Item(2)), 0, ChartData.Tables(2).Rows(sales).Item(2))
 
             chart.Series(expencesSeries.Name).Points.AddXY(ChartData.Tables(2).Rows(sales).Item(4), length)
 
 
         Next
 
-        For sales As UInt16 = 0 To ChartData.Tables(3).Rows.Count - 1
+        For sales As Integer = 0 To ChartData.Tables(3).Rows.Count - 1
 
 
-            income = ChartData.Tables(3).Rows(sales).Item(2)
+            income = If(IsDBNull(ChartData.Tables(3).Rows(sales).Item(2)), 0, ChartData.Tables(3).Rows(sales).Item(2))
 
             chart.Series(incomeSeries.Name).Points.AddXY(ChartData.Tables(3).Rows(sales).Item(4), income)
 

@@ -36,15 +36,16 @@ Public Class isologismos
         IncomeBindingSource.Filter = String.Format("incdate >= #{0:M/dd/yyyy}# AND incdate <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
 
         ' Column 2 is "cost" here and "ammount" below; the hidden grids show only the filtered
-        ' rows, so the filters must be set before summing. No rows gives 0.
+        ' rows, so the filters must be set before summing. No rows gives 0, and so does a row
+        ' saved without an amount.
         For i = 0 To ExpencesBindingSource.Count - 1
-            ex = ex + ExpencesDataGridView.Item(2, i).Value
+            ex = ex + If(IsDBNull(ExpencesDataGridView.Item(2, i).Value), 0, ExpencesDataGridView.Item(2, i).Value)
         Next
         TextBox1.Text = ex & "€"
 
 
         For i = 0 To IncomeBindingSource.Count - 1
-            f = f + IncomeDataGridView.Item(2, i).Value
+            f = f + If(IsDBNull(IncomeDataGridView.Item(2, i).Value), 0, IncomeDataGridView.Item(2, i).Value)
         Next
         TextBox2.Text = f & "€"
         Button2.Visible = True

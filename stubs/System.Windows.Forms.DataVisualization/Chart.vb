@@ -133,7 +133,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 line.Points.Clear()
                 For Each row As Object In rows
                     Dim fields As PropertyDescriptorCollection = TypeDescriptor.GetProperties(row)
-                    line.Points.AddXY(fields(line.XValueMember).GetValue(row), fields(line.YValueMembers).GetValue(row))
+                    ' A row without a value is an empty point on the real control: nothing is drawn.
+                    Dim value As Object = fields(line.YValueMembers).GetValue(row)
+                    If Not IsDBNull(value) Then line.Points.AddXY(fields(line.XValueMember).GetValue(row), value)
                 Next
             Next
             Invalidate()

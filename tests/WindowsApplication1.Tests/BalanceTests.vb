@@ -1,9 +1,10 @@
 Public Class BalanceTests
 
-    Private Const Data As String = "<DataSet1>" &
+    Friend Const Data As String = "<DataSet1>" &
         "<expences><id>1</id><cost>200</cost><expdate>2026-03-10T00:00:00</expdate></expences>" &
         "<expences><id>2</id><cost>35.5</cost><expdate>2026-03-20T00:00:00</expdate></expences>" &
         "<expences><id>3</id><cost>999</cost><expdate>2025-01-01T00:00:00</expdate></expences>" &
+        "<expences><id>4</id><type>wax</type><expdate>2026-06-15T00:00:00</expdate></expences>" &
         "<income><id>1</id><ammount>150</ammount><incdate>2026-03-12T00:00:00</incdate></income>" &
         "<income><id>2</id><ammount>80</ammount><incdate>2026-04-10T00:00:00</incdate></income>" &
         "</DataSet1>"
@@ -37,6 +38,7 @@ Public Class BalanceTests
         Compute(form, #4/1/2026#, #4/30/2026#)
         Assert.Equal("80€", form.sum.Text)
         Assert.Equal(Color.LimeGreen, form.sum.ForeColor)
+        ' June holds only an expense saved without an amount.
         Compute(form, #6/1/2026#, #6/30/2026#)
         Assert.Equal({"0€", "0€", "0€"}, {form.TextBox1.Text, form.TextBox2.Text, form.sum.Text})
         Assert.Equal(Color.Blue, form.sum.ForeColor)
