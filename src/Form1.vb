@@ -7,21 +7,20 @@ Public Class Form1
         Activation.Close()
 
         InspectDataGridView.DataSource = Nothing
-        ' On first run there is no file, so the form starts with an empty DataSet and the first
-        ' save creates it.
-        If My.Computer.FileSystem.FileExists(Xmlstr) Then
-            Me.DataSet1.ReadXml(Xmlstr)
-        End If
+        Try
+            ' On first run there is no file, so the form starts with an empty DataSet and the first
+            ' save creates it.
+            If My.Computer.FileSystem.FileExists(Xmlstr) Then
+                Me.DataSet1.ReadXml(Xmlstr)
+            End If
+        Catch ex As Exception
+
+            MsgBox(Err.Description, , "Beehive")
+        End Try
         ' Mono drops this DataMember while the designer sets it up, so the grid, unbound while the
         ' file is read (else it adds a blank hive), is bound again once it lists inspections.
         InspectBindingSource.DataMember = "FK_hive_inspect"
         InspectDataGridView.DataSource = InspectBindingSource
-        Try
-
-        Catch ex As Exception
-
-            MsgBox(Err.Description, "Beehive")
-        End Try
 
     End Sub
 

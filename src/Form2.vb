@@ -2,13 +2,13 @@ Public Class Form2
     Dim Xmlstr As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "data.xml")
 
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Without the file, no rows are read.
-        If My.Computer.FileSystem.FileExists(Xmlstr) = True Then
-            DataSet1.ReadXml(Xmlstr)
-        End If
         Try
+            ' Without the file, no rows are read.
+            If My.Computer.FileSystem.FileExists(Xmlstr) = True Then
+                DataSet1.ReadXml(Xmlstr)
+            End If
         Catch ex As Exception
-            MsgBox(Err.Description, "Beehive")
+            MsgBox(Err.Description, , "Beehive")
         End Try
     End Sub
 

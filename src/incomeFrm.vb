@@ -1,15 +1,14 @@
 Public Class incomeFrm
     Dim Xmlstr As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "data.xml")
     Private Sub incomeFrm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        ' With no file yet, the list starts empty.
-        If My.Computer.FileSystem.FileExists(Xmlstr) Then
-            DataSet1.ReadXml(Xmlstr)
-        End If
-
         Try
+            ' With no file yet, the list starts empty.
+            If My.Computer.FileSystem.FileExists(Xmlstr) Then
+                DataSet1.ReadXml(Xmlstr)
+            End If
 
         Catch ex As Exception
-            MsgBox(Err.Description, "Beehive")
+            MsgBox(Err.Description, , "Beehive")
             Exit Sub
         End Try
 

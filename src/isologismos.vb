@@ -4,21 +4,20 @@ Public Class isologismos
     Dim Xmlstr As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData), "data.xml")
 
     Private Sub isologismos_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
-        If My.Computer.FileSystem.FileExists(Xmlstr) Then
-            Dim settings As New XmlReaderSettings()
-            ' The file cannot load a DTD or any external resource.
-            settings.DtdProcessing = DtdProcessing.Prohibit
-            settings.XmlResolver = Nothing
-            Using reader As XmlReader = XmlReader.Create(Xmlstr, settings)
-                Me.DataSet1.ReadXml(reader)
-            End Using
-        End If
-        DateTimePicker2.Value = Now
-
         Try
+            If My.Computer.FileSystem.FileExists(Xmlstr) Then
+                Dim settings As New XmlReaderSettings()
+                ' The file cannot load a DTD or any external resource.
+                settings.DtdProcessing = DtdProcessing.Prohibit
+                settings.XmlResolver = Nothing
+                Using reader As XmlReader = XmlReader.Create(Xmlstr, settings)
+                    Me.DataSet1.ReadXml(reader)
+                End Using
+            End If
         Catch ex As Exception
             MsgBox(Err.Description, , "Beehive")
         End Try
+        DateTimePicker2.Value = Now
         Button2.Visible = False
     End Sub
 
