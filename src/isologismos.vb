@@ -29,10 +29,11 @@ Public Class isologismos
 
         Dim i As Integer
 
-        ' Dates inside # are read month first, so this format keeps month/day order; time of day
-        ' is dropped, so both bounds are midnights.
-        ExpencesBindingSource.Filter = String.Format("expdate >= #{0:M/dd/yyyy}# AND expDate <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
-        IncomeBindingSource.Filter = String.Format("incdate >= #{0:M/dd/yyyy}# AND incdate <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
+        ' Dates inside # are read month first, so this format keeps month/day order, written with
+        ' the invariant culture's "/" and calendar; time of day is dropped, so both bounds are
+        ' midnights.
+        ExpencesBindingSource.Filter = String.Format(Globalization.CultureInfo.InvariantCulture, "expdate >= #{0:M/dd/yyyy}# AND expDate <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
+        IncomeBindingSource.Filter = String.Format(Globalization.CultureInfo.InvariantCulture, "incdate >= #{0:M/dd/yyyy}# AND incdate <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
 
         ' Column 2 is "cost" here and "ammount" below; the hidden grids show only the filtered
         ' rows, so the filters must be set before summing. No rows gives 0, and so does a row
