@@ -66,7 +66,7 @@ Partial Class Form1
         Me.ΑρχείοToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ΕξοδαToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ΕσοδαToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ΙσολογισμόςToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ΕxitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -415,7 +415,7 @@ Partial Class Form1
         '
         'ΑρχείοToolStripMenuItem
         '
-        Me.ΑρχείοToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ΕξοδαToolStripMenuItem, Me.ΕσοδαToolStripMenuItem, Me.ExitToolStripMenuItem, Me.ΕxitToolStripMenuItem})
+        Me.ΑρχείοToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ΕξοδαToolStripMenuItem, Me.ΕσοδαToolStripMenuItem, Me.ΙσολογισμόςToolStripMenuItem, Me.ΕxitToolStripMenuItem})
         Me.ΑρχείοToolStripMenuItem.Name = "ΑρχείοToolStripMenuItem"
         Me.ΑρχείοToolStripMenuItem.Size = New System.Drawing.Size(55, 20)
         Me.ΑρχείοToolStripMenuItem.Text = "Αρχείο"
@@ -432,11 +432,11 @@ Partial Class Form1
         Me.ΕσοδαToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
         Me.ΕσοδαToolStripMenuItem.Text = "Εσοδα"
         '
-        'ExitToolStripMenuItem
+        'ΙσολογισμόςToolStripMenuItem
         '
-        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
-        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
-        Me.ExitToolStripMenuItem.Text = "Ισολογισμός"
+        Me.ΙσολογισμόςToolStripMenuItem.Name = "ΙσολογισμόςToolStripMenuItem"
+        Me.ΙσολογισμόςToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
+        Me.ΙσολογισμόςToolStripMenuItem.Text = "Ισολογισμός"
         '
         'ΕxitToolStripMenuItem
         '
@@ -682,7 +682,7 @@ Partial Class Form1
     Friend WithEvents ΑρχείοToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ΕξοδαToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ΕσοδαToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ΙσολογισμόςToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ΕxitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -55,7 +55,7 @@ Public Class Form1
         expences.Show()
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ΙσολογισμόςToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ΙσολογισμόςToolStripMenuItem.Click
         isologismos.Show()
     End Sub
 
