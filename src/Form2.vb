@@ -14,12 +14,12 @@ Public Class Form2
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        New1(DataSet1)
+        AddChart(DataSet1)
 
     End Sub
 
 
-    Public Sub New1(ByVal ChartData As DataSet)
+    Public Sub AddChart(ByVal ChartData As DataSet)
 
         'Build ChartArea and Legend
         Dim chartArea1 As New System.Windows.Forms.DataVisualization.Charting.ChartArea

@@ -81,7 +81,7 @@ Public Class isologismos
     End Sub
 
 
-    Public Sub New1(ByVal ChartData As System.Data.DataSet)
+    Public Sub AddChart(ByVal ChartData As System.Data.DataSet)
         Dim I As Integer
         Dim X As Integer
         Dim Series() As DataVisualization.Charting.Series
@@ -110,7 +110,7 @@ Public Class isologismos
     End Sub
 
     Private Sub Button3_Click_1(sender As System.Object, e As System.EventArgs)
-        New1(Me.DataSet1)
+        AddChart(Me.DataSet1)
     End Sub
 
  
