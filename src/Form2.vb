@@ -24,7 +24,7 @@ Public Class Form2
         'Build ChartArea and Legend
         Dim chartArea1 As New System.Windows.Forms.DataVisualization.Charting.ChartArea
 
-        Dim length As Double
+        Dim cost As Double
         Dim income As Double
         Dim legend1 As New System.Windows.Forms.DataVisualization.Charting.Legend
 
@@ -46,24 +46,24 @@ Public Class Form2
         chart.Series.Add(expencesSeries.Name)
         chart.Series.Add(incomeSeries.Name)
 
-        For sales As Integer = 0 To ChartData.Tables(2).Rows.Count - 1
+        For i As Integer = 0 To ChartData.Tables(2).Rows.Count - 1
 
 
             ' Columns are read by position: column 2 gives the plotted amount (0 when none was
             ' entered), column 4 the X value.
-            length = If(IsDBNull(ChartData.Tables(2).Rows(sales).Item(2)), 0, ChartData.Tables(2).Rows(sales).Item(2))
+            cost = If(IsDBNull(ChartData.Tables(2).Rows(i).Item(2)), 0, ChartData.Tables(2).Rows(i).Item(2))
 
-            chart.Series(expencesSeries.Name).Points.AddXY(ChartData.Tables(2).Rows(sales).Item(4), length)
+            chart.Series(expencesSeries.Name).Points.AddXY(ChartData.Tables(2).Rows(i).Item(4), cost)
 
 
         Next
 
-        For sales As Integer = 0 To ChartData.Tables(3).Rows.Count - 1
+        For i As Integer = 0 To ChartData.Tables(3).Rows.Count - 1
 
 
-            income = If(IsDBNull(ChartData.Tables(3).Rows(sales).Item(2)), 0, ChartData.Tables(3).Rows(sales).Item(2))
+            income = If(IsDBNull(ChartData.Tables(3).Rows(i).Item(2)), 0, ChartData.Tables(3).Rows(i).Item(2))
 
-            chart.Series(incomeSeries.Name).Points.AddXY(ChartData.Tables(3).Rows(sales).Item(4), income)
+            chart.Series(incomeSeries.Name).Points.AddXY(ChartData.Tables(3).Rows(i).Item(4), income)
 
 
         Next
