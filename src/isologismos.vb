@@ -23,9 +23,9 @@ Public Class isologismos
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
 
-        Dim f As Double
+        Dim income As Double
 
-        Dim ex As Double
+        Dim cost As Double
 
         Dim i As Integer
 
@@ -39,28 +39,28 @@ Public Class isologismos
         ' rows, so the filters must be set before summing. No rows gives 0, and so does a row
         ' saved without an amount.
         For i = 0 To ExpencesBindingSource.Count - 1
-            ex = ex + If(IsDBNull(ExpencesDataGridView.Item(2, i).Value), 0, ExpencesDataGridView.Item(2, i).Value)
+            cost = cost + If(IsDBNull(ExpencesDataGridView.Item(2, i).Value), 0, ExpencesDataGridView.Item(2, i).Value)
         Next
-        TextBox1.Text = ex & "€"
+        TextBox1.Text = cost & "€"
 
 
         For i = 0 To IncomeBindingSource.Count - 1
-            f = f + If(IsDBNull(IncomeDataGridView.Item(2, i).Value), 0, IncomeDataGridView.Item(2, i).Value)
+            income = income + If(IsDBNull(IncomeDataGridView.Item(2, i).Value), 0, IncomeDataGridView.Item(2, i).Value)
         Next
-        TextBox2.Text = f & "€"
+        TextBox2.Text = income & "€"
         Button2.Visible = True
 
-        Dim sum1 As Double
-        sum1 = f - ex
+        Dim balance As Double
+        balance = income - cost
         ' Income 150 and expenses 200 give -50€ in red; zero is blue and a surplus is green.
-        If sum1 = 0 Then
+        If balance = 0 Then
             sum.ForeColor = Color.Blue
-        ElseIf sum1 > 0 Then
+        ElseIf balance > 0 Then
             sum.ForeColor = Color.LimeGreen
-        ElseIf sum1 < 0 Then
+        ElseIf balance < 0 Then
             sum.ForeColor = Color.Red
         End If
-        sum.Text = sum1 & "€"
+        sum.Text = balance & "€"
     End Sub
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
@@ -68,15 +68,15 @@ Public Class isologismos
         Chart2.DataSource = IncomeBindingSource
         ' "Series1" is found only on the first click, since it is renamed below; that is why the
         ' button is disabled after one use.
-        Dim S As DataVisualization.Charting.Series = Chart1.Series("Series1")
-        S.Name = "Eξοδα"
-        Dim T As DataVisualization.Charting.Series = Chart2.Series("Series1")
-        T.Name = "Εσοδα"
-        Chart1.Series(S.Name).XValueMember = "expdate"
-        Chart1.Series(S.Name).YValueMembers = "cost"
+        Dim expencesSeries As DataVisualization.Charting.Series = Chart1.Series("Series1")
+        expencesSeries.Name = "Eξοδα"
+        Dim incomeSeries As DataVisualization.Charting.Series = Chart2.Series("Series1")
+        incomeSeries.Name = "Εσοδα"
+        Chart1.Series(expencesSeries.Name).XValueMember = "expdate"
+        Chart1.Series(expencesSeries.Name).YValueMembers = "cost"
 
-        Chart2.Series(T.Name).XValueMember = "incdate"
-        Chart2.Series(T.Name).YValueMembers = "ammount"
+        Chart2.Series(incomeSeries.Name).XValueMember = "incdate"
+        Chart2.Series(incomeSeries.Name).YValueMembers = "ammount"
         Button2.Enabled = False
     End Sub
 
