@@ -67,7 +67,7 @@ Partial Class Form1
         Me.ΕξοδαToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ΕσοδαToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ΙσολογισμόςToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ΕxitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -415,7 +415,7 @@ Partial Class Form1
         '
         'ΑρχείοToolStripMenuItem
         '
-        Me.ΑρχείοToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ΕξοδαToolStripMenuItem, Me.ΕσοδαToolStripMenuItem, Me.ΙσολογισμόςToolStripMenuItem, Me.ΕxitToolStripMenuItem})
+        Me.ΑρχείοToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ΕξοδαToolStripMenuItem, Me.ΕσοδαToolStripMenuItem, Me.ΙσολογισμόςToolStripMenuItem, Me.ExitToolStripMenuItem})
         Me.ΑρχείοToolStripMenuItem.Name = "ΑρχείοToolStripMenuItem"
         Me.ΑρχείοToolStripMenuItem.Size = New System.Drawing.Size(55, 20)
         Me.ΑρχείοToolStripMenuItem.Text = "Αρχείο"
@@ -438,11 +438,11 @@ Partial Class Form1
         Me.ΙσολογισμόςToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
         Me.ΙσολογισμόςToolStripMenuItem.Text = "Ισολογισμός"
         '
-        'ΕxitToolStripMenuItem
+        'ExitToolStripMenuItem
         '
-        Me.ΕxitToolStripMenuItem.Name = "ΕxitToolStripMenuItem"
-        Me.ΕxitToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
-        Me.ΕxitToolStripMenuItem.Text = "Εxit"
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(140, 22)
+        Me.ExitToolStripMenuItem.Text = "Εxit"
         '
         'AboutToolStripMenuItem
         '
@@ -684,7 +684,7 @@ Partial Class Form1
     Friend WithEvents ΕσοδαToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ΙσολογισμόςToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ΕxitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents LocationTextBox As System.Windows.Forms.TextBox
     Friend WithEvents UpdateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
